@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+
+    Friend WithEvents ButtonItem7 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem18 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar3 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItem19 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MetroStatusBar1 As DevComponents.DotNetBar.Metro.MetroStatusBar
+    Friend WithEvents RibbonBar5 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents RibbonBar4 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItem27 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar7 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItem34 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar6 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ItemContainer7 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ButtonItem28 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem29 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem30 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents CheckBoxItem2 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents CheckBoxItem3 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents RibbonBar10 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItem35 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar9 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItem32 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem33 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar8 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItem31 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents WarningBox1 As DevComponents.DotNetBar.Controls.WarningBox
+    Friend WithEvents btnDownload As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents GroupBox1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents RibbonPanel4 As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents RibbonBar11 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItem9 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonTabItem4 As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents ButtonItem2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem10 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SuperTooltip1 As DevComponents.DotNetBar.SuperTooltip
+    Friend WithEvents RibbonBar12 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ComboItem1 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem2 As DevComponents.Editors.ComboItem
+    Friend WithEvents ItemContainer8 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents CheckBoxItem1 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents ComboItem3 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem4 As DevComponents.Editors.ComboItem
+    Friend WithEvents ButtonItem11 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem26 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RatingItem1 As DevComponents.DotNetBar.RatingItem
+    Friend WithEvents ComboItem5 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem6 As DevComponents.Editors.ComboItem
+    Friend WithEvents ButtonItem36 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem37 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem38 As DevComponents.DotNetBar.ButtonItem
+End Class

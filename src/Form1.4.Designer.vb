@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+
+    Friend WithEvents ButtonItem61 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonX2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ReflectionLabel4 As DevComponents.DotNetBar.Controls.ReflectionLabel
+    Friend WithEvents ButtonX4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ReflectionLabel1 As DevComponents.DotNetBar.Controls.ReflectionLabel
+    Friend WithEvents ButtonX3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents ReflectionLabel2 As DevComponents.DotNetBar.Controls.ReflectionLabel
+    Friend WithEvents ButtonX5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX6 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonItem23 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnInstall As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents SymbolBox2 As DevComponents.DotNetBar.Controls.SymbolBox
+    Friend WithEvents SymbolBox3 As DevComponents.DotNetBar.Controls.SymbolBox
+    Friend WithEvents SymbolBox4 As DevComponents.DotNetBar.Controls.SymbolBox
+    Friend WithEvents SymbolBox5 As DevComponents.DotNetBar.Controls.SymbolBox
+    Friend WithEvents SymbolBox6 As DevComponents.DotNetBar.Controls.SymbolBox
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents txtBenutzername As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtLizenzcode As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtSonstiges As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtBemerkung As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents Highlighter1 As DevComponents.DotNetBar.Validator.Highlighter
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtErneuerungsdatum As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtKaufdatum As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txtGeschaeftlich As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtPrivat As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtLizenzart As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Line1 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents Flyout1 As DevComponents.DotNetBar.Controls.Flyout
+    Friend WithEvents Flyout2 As DevComponents.DotNetBar.Controls.Flyout
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SymbolBox7 As DevComponents.DotNetBar.Controls.SymbolBox
+    Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SymbolBox8 As DevComponents.DotNetBar.Controls.SymbolBox
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnPrivatanbieter As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ReflectionLabel3 As DevComponents.DotNetBar.Controls.ReflectionLabel
+    Friend WithEvents RibbonBar13 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItem62 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnKommerziell As DevComponents.DotNetBar.ButtonX
+End Class
