@@ -74,7 +74,7 @@ Module Module2
         Dim text_download As String
         Try
             If My.Computer.Network.IsAvailable = True Then
-                My.Computer.Network.DownloadFile("https://updates.example/update/lizenzomat.ini", Application.CommonAppDataPath & "lizenzomat.ini")
+                My.Computer.Network.DownloadFile(My.Settings.UpdateAdresse, Application.CommonAppDataPath & "lizenzomat.ini")
                 text_download = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "lizenzomat.ini")
                 ' Only a version above the one running opens the update window and shows the
                 ' warning box.
@@ -212,7 +212,7 @@ Module Module2
     Public Function dbFieldExists(ByVal TableName As String, ByVal FieldName As String) As Boolean
         Try
             Dim con As New SqlCeConnection
-            con.ConnectionString = "datasource = Lizenzomat.sdf;Password=YOUR_DB_PASSWORD"
+            con.ConnectionString = "datasource = Lizenzomat.sdf;Password=<password>"
             con.Open()
 
             ' LIKE without wildcards matches the exact name, but "_" and "%" in either argument
@@ -247,7 +247,7 @@ Module Module2
         Dim text_download As String
         Try
             If My.Computer.Network.IsAvailable = True Then
-                My.Computer.Network.DownloadFile("https://updates.example/update/lizenzomat.ini", Application.CommonAppDataPath & "lizenzomat.ini")
+                My.Computer.Network.DownloadFile(My.Settings.UpdateAdresse, Application.CommonAppDataPath & "lizenzomat.ini")
                 text_download = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "lizenzomat.ini")
                 If text_download > Application.ProductVersion Then
                     frmAutoUpdate.lblOnline.Text = "<b><font size=""+10""><font color=""#B02B2C"">" & text_download & "</font></font></b>"

@@ -72,7 +72,7 @@ Public Class frmDatenbanktools
     Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
         ProgressBar1.Visible = True
         Me.Cursor = Cursors.WaitCursor
-        Dim engine As New SqlCeEngine("datasource = Lizenzomat.sdf;Password=YOUR_DB_PASSWORD")
+        Dim engine As New SqlCeEngine("datasource = Lizenzomat.sdf;Password=<password>")
         ' Shrink reclaims empty pages inside the existing file; the new size can only be read
         ' after it returns.
         engine.Shrink()
@@ -86,12 +86,12 @@ Public Class frmDatenbanktools
     Private Sub ButtonX3_Click(sender As Object, e As EventArgs) Handles ButtonX3.Click
         ProgressBar1.Visible = True
         Me.Cursor = Cursors.WaitCursor
-        Dim engine As New SqlCeEngine("datasource = Lizenzomat.sdf;Password=YOUR_DB_PASSWORD")
+        Dim engine As New SqlCeEngine("datasource = Lizenzomat.sdf;Password=<password>")
         'Compact everything
         ProgressBar1.Visible = True
         ' Compact with Nothing rebuilds the database into the same file.
         engine.Compact(Nothing)
-        engine.Compact("datasource = Lizenzomat.sdf;Password=YOUR_DB_PASSWORD")
+        engine.Compact("datasource = Lizenzomat.sdf;Password=<password>")
 
         lblGroesseDanach.Text = GetFileSize(Application.StartupPath & "\Lizenzomat.sdf")
         MessageBoxEx.Show("Die Aktion wurde erfolgreich beendet.", "Aktion beendet", MessageBoxButtons.OK, MessageBoxIcon.None)
@@ -102,7 +102,7 @@ Public Class frmDatenbanktools
     Private Sub ButtonX4_Click(sender As Object, e As EventArgs) Handles ButtonX4.Click
         ProgressBar1.Visible = True
         Me.Cursor = Cursors.WaitCursor
-        Dim engine As New SqlCeEngine("datasource = Lizenzomat.sdf;Password=YOUR_DB_PASSWORD")
+        Dim engine As New SqlCeEngine("datasource = Lizenzomat.sdf;Password=<password>")
         'Verify and repair
         If engine.Verify() = False Then
 

@@ -1,0 +1,3 @@
+CREATE TABLE Lizenzen (Programmname nvarchar(255), Benutzername nvarchar(255), Lizenzcode nvarchar(1000), Sonstiges nvarchar(1000), Bemerkung ntext, Download nvarchar(2000), Kaufdatum nvarchar(10), Erneuerungsdatum nvarchar(10), PfadInstall nvarchar(2000), Privat nvarchar(1), Geschaeftlich nvarchar(1), Lizenzart nvarchar(100), Bild ntext, Lizenzanzahl nvarchar(100), Computer nvarchar(300), Lizenzkosten nvarchar(100));
+CREATE TABLE Benutzer (ID nvarchar(3), Anrede nvarchar(50), Firma nvarchar(100), Vorname nvarchar(100), Nachname nvarchar(100), Strasse nvarchar(100), Wohnort nvarchar(100), Telefon nvarchar(50), Mail nvarchar(100), PLZ_NEU nvarchar(10));
+INSERT INTO Benutzer VALUES ('001', '', '', '', '', '', '', '', '', '');

@@ -1,0 +1,137 @@
+' Stands in for SQL Server Compact 4 (System.Data.SqlServerCe) over Mono.Data.Sqlite.
+Imports System.Data.Common
+Imports System.Text.RegularExpressions
+Imports Mono.Data.Sqlite
+
+Namespace System.Data.SqlServerCe
+
+    Public Class SqlCeConnection
+        Friend C As New SqliteConnection
+        Private S As String
+
+        Public Property ConnectionString As String
+            Get
+                Return S
+            End Get
+            Set(value As String)
+                S = value
+                C.ConnectionString = Map(value)
+            End Set
+        End Property
+
+        Friend Shared Function Map(s As String) As String
+            Dim b As New DbConnectionStringBuilder With {.ConnectionString = s}
+            Return "Data Source=" & b("datasource").ToString & ";FailIfMissing=True"
+        End Function
+
+        Public Sub Open()
+            C.Open()
+        End Sub
+
+        Public Sub Close()
+            C.Close()
+        End Sub
+    End Class
+
+    Public Class SqlCeCommand
+        Friend C As New SqliteCommand
+        Private Cn As SqlCeConnection
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(sql As String, connection As SqlCeConnection)
+            CommandText = sql
+            Me.Connection = connection
+        End Sub
+
+        Public Property Connection As SqlCeConnection
+            Get
+                Return Cn
+            End Get
+            Set(value As SqlCeConnection)
+                Cn = value
+                C.Connection = value.C
+            End Set
+        End Property
+
+        Public Property CommandText As String
+            Get
+                Return C.CommandText
+            End Get
+            Set(value As String)
+                C.CommandText = Regex.Replace(value, "Information_Schema\.Columns", "(SELECT m.name AS Table_Name, p.name AS Column_Name FROM sqlite_master m, pragma_table_info(m.name) p)", RegexOptions.IgnoreCase)
+            End Set
+        End Property
+
+        Public ReadOnly Property Parameters As New SqlCeParameterCollection With {.P = C.Parameters}
+
+        Public Function ExecuteNonQuery() As Integer
+            Return C.ExecuteNonQuery()
+        End Function
+
+        Public Function ExecuteScalar() As Object
+            Return C.ExecuteScalar()
+        End Function
+    End Class
+
+    Public Class SqlCeParameterCollection
+        Friend P As SqliteParameterCollection
+
+        Public Sub AddWithValue(name As String, value As Object)
+            P.AddWithValue(name, value)
+        End Sub
+    End Class
+
+    Public Class SqlCeDataAdapter
+        Inherits DbDataAdapter
+
+        Public Sub New(cmd As SqlCeCommand)
+            SelectCommand = cmd.C
+        End Sub
+
+        Public Sub New(sql As String, cn As SqlCeConnection)
+            Me.New(New SqlCeCommand(sql, cn))
+        End Sub
+    End Class
+
+    Public Class SqlCeCommandBuilder
+        Public Sub New(da As SqlCeDataAdapter)
+        End Sub
+    End Class
+
+    Public Class SqlCeEngine
+        Private S As String
+
+        Public Sub New(connectionString As String)
+            S = connectionString
+        End Sub
+
+        Private Function Run(sql As String) As Object
+            Using c As New SqliteConnection(SqlCeConnection.Map(S))
+                c.Open()
+                Return New SqliteCommand(sql, c).ExecuteScalar()
+            End Using
+        End Function
+
+        Public Sub Shrink()
+            Run("VACUUM")
+        End Sub
+
+        Public Sub Compact(destConnection As String)
+            Run("VACUUM")
+        End Sub
+
+        Public Function Verify() As Boolean
+            Return Run("PRAGMA integrity_check").ToString = "ok"
+        End Function
+
+        Public Sub Repair(connectionString As String, options As RepairOption)
+            Run("VACUUM")
+        End Sub
+    End Class
+
+    Public Enum RepairOption
+        RecoverCorruptedRows = 1
+    End Enum
+End Namespace
