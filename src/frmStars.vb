@@ -23,7 +23,7 @@ Public Class frmStars
             EMail.IsBodyHtml = True
             EMail.Body = MailText
 
-            Dim SmptMail As New SmtpClient("mail.pelbemex-nrw.de")
+            Dim SmptMail As New SmtpClient(My.Settings.SmtpServer)
             SmptMail.Port = 25
             SmptMail.EnableSsl = False
             SmptMail.Credentials = New System.Net.NetworkCredential("host@pelbemex-nrw.de", "YOUR_SMTP_PASSWORD")

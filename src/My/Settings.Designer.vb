@@ -691,6 +691,30 @@ Namespace My
                 Me("Bezeichner15") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/update/lizenzomat.ini")>  _
+        Public Property UpdateAdresse() As String
+            Get
+                Return CType(Me("UpdateAdresse"),String)
+            End Get
+            Set
+                Me("UpdateAdresse") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("mail.pelbemex-nrw.de")>  _
+        Public Property SmtpServer() As String
+            Get
+                Return CType(Me("SmtpServer"),String)
+            End Get
+            Set
+                Me("SmtpServer") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
