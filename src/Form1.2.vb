@@ -339,7 +339,7 @@ Partial Public Class Form1
     'Anzeigen des Text im Tooltip
     Dim oToolTip As New ToolTip
 
-    Private Sub ListBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseMove
 
         Dim sNewTip As String = ""
         ' No tip is computed while a mouse button is held; sNewTip stays empty and the tip is
@@ -369,7 +369,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ListBox1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.MouseLeave
 
         oToolTip.SetToolTip(ListBox1, "")
 

@@ -28,7 +28,7 @@ Public Class frmBenutzer
     ''' Process.Start with a mailto: URI opens the default mail handler. An empty box still sends a
     ''' bare "mailto:".
     ''' </summary>
-    Private Sub benMail_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub benMail_DoubleClick(sender As Object, e As EventArgs) Handles benMail.DoubleClick
         Try
             ' MAIL SENDEN
             Process.Start("mailto:" & benMail.Text)

@@ -138,7 +138,7 @@ Public Class frmDatensicherungFTP
         Return HK.EncryptedString
     End Function
 
-    Public Function KeyOff(Passwort As String)
+    Public Function KeyOff(Passwort As String) As String
         Dim HK As New cCrypt
         HK.Decrypt(256, Passwort, "<ENCRYPTION_KEY>")
         Return HK.DecryptedString
