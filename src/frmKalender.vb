@@ -1,0 +1,10 @@
+' Stand-in for the missing calendar window: lists every entry's purchase and renewal date.
+Public Class frmKalender
+
+    Private Sub frmKalender_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
+        If Me.Visible Then
+            ListViewEx1.Items.Clear()
+            ReadData_Ablauf()
+        End If
+    End Sub
+End Class
