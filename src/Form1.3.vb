@@ -436,7 +436,7 @@ Partial Public Class Form1
 
         ' Shown non-modally with Me as owner, so the order window stays in front of the main
         ' window and is minimized with it.
-        frmBestellung.Show(Me)
+        frmPayPal.Show(Me)
 
     End Sub
 
