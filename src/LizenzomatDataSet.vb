@@ -1,4 +1,4 @@
-' Stands in for the designer-generated typed DataSet of Lizenzomat.sdf.
+' The DataSet that Form1's designer declares; nothing fills it.
 Public Class LizenzomatDataSet
     Inherits DataSet
 End Class

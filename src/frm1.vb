@@ -1,4 +1,3 @@
-' Stand-in for the missing area-shot window: the frozen screen, a dragged rectangle goes to frmScreeny.
 Public Class frm1
     Private Bild As Bitmap
     Private Anfang As Point

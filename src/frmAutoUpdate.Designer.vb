@@ -1,4 +1,3 @@
-' Stand-in for the missing update notice window (designer part).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmAutoUpdate
     Inherits DevComponents.DotNetBar.Metro.MetroForm

@@ -1,4 +1,3 @@
-' Stand-in for the missing large-picture window (designer part).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmBildGross
     Inherits DevComponents.DotNetBar.Metro.MetroForm

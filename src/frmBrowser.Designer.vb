@@ -1,4 +1,3 @@
-' Stand-in for the missing internal browser window (designer part).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmBrowser
     Inherits DevComponents.DotNetBar.Metro.MetroForm

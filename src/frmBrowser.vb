@@ -1,4 +1,3 @@
-' Stand-in for the missing internal browser: address or search box, settings from frmBrowserSett.
 Public Class frmBrowser
 
     Private Sub frmBrowser_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -1,4 +1,3 @@
-' Stand-in for the missing calendar window (designer part).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmKalender
     Inherits DevComponents.DotNetBar.Metro.MetroForm

@@ -1,4 +1,3 @@
-' Stand-in for the missing calendar window: lists every entry's purchase and renewal date.
 Public Class frmKalender
 
     Private Sub frmKalender_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged

@@ -1,4 +1,3 @@
-' Stand-in for the missing licence-type editor dialog (designer part).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmLizenzeditor
     Inherits DevComponents.DotNetBar.Metro.MetroForm

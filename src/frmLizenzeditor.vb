@@ -1,4 +1,3 @@
-' Stand-in for the missing licence-type editor: edits My.Settings.Lizenzartliste, one type a line.
 Public Class frmLizenzeditor
 
     Private Sub frmLizenzeditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load

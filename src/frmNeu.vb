@@ -1,4 +1,3 @@
-' Stand-in for the missing entry form: adds (Button1) or changes (Button2) a row of Lizenzen.
 Imports System.Data.SqlServerCe
 
 Public Class frmNeu

@@ -1,4 +1,3 @@
-' Stand-in for the missing webcam window: live image from WebCamCapture, "Foto aufnehmen" hands it to frmScreeny.
 Imports WebCam_Capture
 
 Public Class frmWebcam

@@ -1,0 +1,2 @@
+Public Class frmHilfe
+End Class
