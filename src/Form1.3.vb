@@ -186,6 +186,7 @@ Partial Public Class Form1
                 Me.Cursor = Cursors.Default
 
             End If
+            ExportTXT = ""
 
             Exit Sub
 
@@ -339,6 +340,7 @@ Partial Public Class Form1
                 Me.Cursor = Cursors.Default
 
             End If
+            ExportHTML = ""
 
             Exit Sub
 
