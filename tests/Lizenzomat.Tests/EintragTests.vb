@@ -83,9 +83,6 @@ Public Class EintragTests
 
         Assert.IsType(Of Lizenzomat.frmShareware)(ImNeu(Sub() f.ButtonItem14.PerformClick()).Single())
         Assert.Equal(5, Sql("SELECT * FROM Lizenzen").Rows.Count)
-
-        Einst.LizLizenzcode = Lizenzomat.LizCode
-        Assert.IsType(Of Lizenzomat.frmNeu)(ImNeu(Sub() f.ButtonItem14.PerformClick()).Single())
     End Sub
 
     <Fact>

@@ -9,12 +9,17 @@ Public Module Umgebung
     Public Const Verbindung As String = "datasource = Lizenzomat.sdf;Password=<password>"
 
     ''' <summary>Makes a temporary working folder with a database from the shipped schema and the
-    ''' given programs (name, user, code), and closes every form of a previous test.</summary>
+    ''' given programs (name, user, code), closes every form of a previous test and clears the
+    ''' settings that would stop or change the start (update check, passwords, stored code).</summary>
     Public Function NeueDatenbank(ParamArray programme As String()) As String
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
         Forms.Form1 = Nothing
+        With Global.Lizenzomat.My.MySettings.Default
+            .AutoUpdate = False : .PrgPasswort = "" : .PrgPasswort256 = "" : .PrgExit = False
+            .LizLizenzcode = "" : .Tab_Fontsize = 10
+        End With
         Dim ordner = Path.Combine(Path.GetTempPath(), "liz" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(ordner)
         Dim schema = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Lizenzomat.sql"))
