@@ -112,6 +112,7 @@ Public Class DialogTests
         End Sub)
         Dim gespeichert = Einst.PrgPasswort, tan = Einst.PrgPasswort256
         NeueDatenbank("Alpha", "Beta")
+        Einst.PrgPasswort = gespeichert
         Dim geladen = -1
         Im(Of Lizenzomat.frm256Bit)(Sub() f = StarteForm1(), Sub(d)
             geladen = Forms.Form1.ListBox1.Items.Count
