@@ -54,28 +54,6 @@ Public Class AussenTests
         If Kopiert Then File.Delete(StartDb)
     End Sub
 
-    ''' <summary>Runs the action in the dialog of type T once oeffne has shown it, then closes it;
-    ''' a failed check inside is thrown here.</summary>
-    Private Sub ImDialog(Of T As Form)(oeffne As Action, aktion As Action(Of T))
-        Dim fehler As Exception = Nothing
-        Dim z As New Timer With {.Interval = 100}
-        AddHandler z.Tick, Sub()
-                               Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                               If d Is Nothing Then Return
-                               z.Stop()
-                               Try
-                                   aktion(d)
-                               Catch ex As Exception
-                                   fehler = ex
-                               End Try
-                               If d.Visible Then d.Close()
-                           End Sub
-        z.Start()
-        oeffne()
-        z.Dispose()
-        If fehler IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fehler).Throw()
-    End Sub
-
     Private Shared Sub Warte(bedingung As Func(Of Boolean))
         Dim bis = Now.AddSeconds(30)
         Do Until bedingung() OrElse Now > bis
@@ -139,7 +117,7 @@ Public Class AussenTests
         f.RatingItem1.RatingValue = 4
         Dim meldung = Antworte("OK")
         Dim anzeige As String = Nothing
-        ImDialog(Of Lizenzomat.frmStars)(Sub() f.RatingItem1.PerformClick(),
+        Im(Of Lizenzomat.frmStars)(Sub() f.RatingItem1.PerformClick(),
                                          Sub(d)
                                              anzeige = d.LabelX1.Text
                                              d.txtMitteilung.Text = "<Gut> & ""schön"""
@@ -160,7 +138,7 @@ Public Class AussenTests
         Einst.SmtpServer = "127.0.0.2"
         Dim f = StarteForm1()
         Dim meldung = Antworte("OK")
-        ImDialog(Of Lizenzomat.frmStars)(Sub() f.RatingItem1.PerformClick(), Sub(d) d.ButtonX1.PerformClick())
+        Im(Of Lizenzomat.frmStars)(Sub() f.RatingItem1.PerformClick(), Sub(d) d.ButtonX1.PerformClick())
         Assert.Contains("Fehler beim Versenden", meldung.Single())
     End Sub
 
@@ -192,7 +170,7 @@ Public Class AussenTests
         File.Delete(aufServer)
         Dim f = StarteForm1()
         Assert.Equal(1, f.ListBox1.Items.Count)
-        ImDialog(Of Lizenzomat.frmDatensicherungFTP)(Sub() f.ButtonItem23.PerformClick(),
+        Im(Of Lizenzomat.frmDatensicherungFTP)(Sub() f.ButtonItem23.PerformClick(),
             Sub(d)
                 d.txtServerURL.Text = Umg("LIZ_FTP")
                 d.txtUser.Text = ""
@@ -224,7 +202,7 @@ Public Class AussenTests
         Einst.FTPurl = Umg("LIZ_FTP") : Einst.FTPuser = "lizenz"
         Einst.FTPpasswort = Forms.frmDatensicherungFTP.KeyOn("falsch")
         Dim f = StarteForm1()
-        ImDialog(Of Lizenzomat.frmDatensicherungFTP)(Sub() f.ButtonX5.PerformClick(),
+        Im(Of Lizenzomat.frmDatensicherungFTP)(Sub() f.ButtonX5.PerformClick(),
             Sub(d)
                 d.ButtonX1.PerformClick()
                 Assert.Contains("530", Toast(d))
@@ -241,7 +219,7 @@ Public Class AussenTests
         Einst.LocalPfad = ordner : Einst.LocalPfad_Check = True : Einst.FormCloseCheck = True
         Dim f = StarteForm1()
         Dim ziel As String = Nothing, fortschritt As String = Nothing
-        ImDialog(Of Lizenzomat.frmDownload)(Sub() f.btnDownload.PerformClick(),
+        Im(Of Lizenzomat.frmDownload)(Sub() f.btnDownload.PerformClick(),
             Sub(d)
                 ziel = d.txtLocalFile.Text
                 d.CheckPfad.Checked = False
@@ -263,7 +241,7 @@ Public Class AussenTests
         Einst.LocalPfad = ordner : Einst.LocalPfad_Check = True : Einst.FormCloseCheck = True
         Dim f = StarteForm1()
         Dim meldung = Antworte("OK")
-        ImDialog(Of Lizenzomat.frmDownload)(Sub() f.btnDownload.PerformClick(),
+        Im(Of Lizenzomat.frmDownload)(Sub() f.btnDownload.PerformClick(),
             Sub(d)
                 d.Button1.PerformClick()
                 Warte(Function() meldung.Count > 0)
@@ -286,11 +264,11 @@ Public Class AussenTests
         Dim neu As IEnumerable(Of String) = Nothing
         Warte(Function()
                   neu = ordner.SelectMany(Function(o) Directory.GetFiles(o, "*.pdf")).Except(vorher).ToList()
-                  Return neu.Any()
+                  Return neu.Any() AndAlso File.ReadAllText(neu.First()).TrimEnd().EndsWith("%%EOF")
               End Function)
         Assert.StartsWith("%PDF", File.ReadAllText(neu.First()))
         Assert.Equal(1, seiten)
-        ImDialog(Of PrintPreviewDialog)(Sub() f.ButtonItem53.PerformClick(), Sub() Warte(Function() seiten = 2))
+        Im(Of PrintPreviewDialog)(Sub() f.ButtonItem53.PerformClick(), Sub() Warte(Function() seiten = 2))
         Assert.Equal(2, seiten)
         Assert.Equal("Alpha", f.PrintDocument1.DocumentName)
     End Sub

@@ -16,28 +16,6 @@ Public Class DialogTests
         Next
     End Sub
 
-    ''' <summary>Runs the action in the visible form of type T once oeffne shows it, then closes it if
-    ''' still open; a failed check inside is thrown here.</summary>
-    Private Sub Im(Of T As Form)(oeffne As Action, aktion As Action(Of T))
-        Dim fehler As Exception = Nothing
-        Dim z As New Timer With {.Interval = 100}
-        AddHandler z.Tick, Sub()
-            Dim d = System.Windows.Forms.Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-            If d Is Nothing Then Return
-            z.Stop()
-            Try
-                aktion(d)
-            Catch ex As Exception
-                fehler = ex
-            End Try
-            If d.Visible Then d.Close()
-        End Sub
-        z.Start()
-        oeffne()
-        z.Dispose()
-        If fehler IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fehler).Throw()
-    End Sub
-
     Private Shared Sub Klick(c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub

@@ -75,4 +75,26 @@ Public Module Umgebung
         Application.DoEvents()
         Return Forms.Form1
     End Function
+
+    ''' <summary>Runs the action in the visible form of type T once oeffne shows it, then closes it if
+    ''' still open; a failed check inside is thrown here.</summary>
+    Public Sub Im(Of T As Form)(oeffne As Action, aktion As Action(Of T))
+        Dim fehler As Exception = Nothing
+        Dim z As New Timer With {.Interval = 100}
+        AddHandler z.Tick, Sub()
+            Dim d = System.Windows.Forms.Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+            If d Is Nothing Then Return
+            z.Stop()
+            Try
+                aktion(d)
+            Catch ex As Exception
+                fehler = ex
+            End Try
+            If d.Visible Then d.Close()
+        End Sub
+        z.Start()
+        oeffne()
+        z.Dispose()
+        If fehler IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fehler).Throw()
+    End Sub
 End Module
