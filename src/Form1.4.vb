@@ -494,6 +494,9 @@ Partial Public Class Form1
         ' HasMorePages is never set, so it stays False and the whole record is drawn on a single
         ' page.
         PrintDocument1.DocumentName = txtProgrammname.Text
+        ' The layout is in 1/100 inch. Mono's print path draws in points (1/72 inch) whatever
+        ' PageUnit says, and it is the only one that reports no visible clip area.
+        If e.Graphics.VisibleClipBounds.IsEmpty Then e.Graphics.ScaleTransform(0.72F, 0.72F)
         ' Each field takes 90 units: caption at y, value at y + 30, next caption at y + 90. The
         ' last value sits at 1050. A new field has to shift everything below it.
         e.Graphics.DrawString(My.Settings.Bezeichner1 & ":", New Font("Arial", 14, FontStyle.Underline), Brushes.Black, New Point(50, 30))
@@ -559,7 +562,9 @@ Partial Public Class Form1
     Private Sub ButtonItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem16.Click
 
         If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' Printing starts only on OK; cancelling the dialog prints nothing.
+            ' Printing starts only on OK; cancelling the dialog prints nothing. Mono's preview
+            ' leaves its own print controller on the shared document, so printing sets the plain one.
+            Me.PrintDocument1.PrintController = New StandardPrintController()
             Me.PrintDocument1.Print()
         End If
     End Sub

@@ -253,11 +253,26 @@ Public Class AussenTests
     <Fact>
     Public Sub DruckenUndVorschau()
         Start("Alpha")
+        Sql("UPDATE Lizenzen SET Sonstiges = 'example.org', Bemerkung = 'Bemerkt', Download = '/tmp/a.zip', Kaufdatum = '01.02.2020', " &
+            "Erneuerungsdatum = '01.02.2030', PfadInstall = '/tmp/setup.sh', Privat = '1', Lizenzart = 'Einzelplatz', " &
+            "Lizenzanzahl = '3', Lizenzkosten = '49,95' WHERE Programmname = @p", "Alpha")
         Dim ordner = {"/root/PDF", "/var/spool/cups-pdf/ANONYMOUS"}.Where(Function(o) Directory.Exists(o))
         Dim vorher = ordner.SelectMany(Function(o) Directory.GetFiles(o, "*.pdf")).ToList()
         Dim f = StarteForm1()
         Dim seiten = 0
         AddHandler f.PrintDocument1.PrintPage, Sub() seiten += 1
+        ' A preview shows the white page in its grey area; an empty preview is grey only.
+        Dim vorschau = Sub(soll As Integer) Im(Of PrintPreviewDialog)(Sub() f.ButtonItem53.PerformClick(),
+            Sub(d)
+                Warte(Function() seiten = soll)
+                System.Windows.Forms.Application.DoEvents()
+                Dim c = d.PrintPreviewControl
+                Using bild As New Bitmap(c.Width, c.Height)
+                    c.DrawToBitmap(bild, New Rectangle(0, 0, c.Width, c.Height))
+                    Assert.Equal(Color.White.ToArgb(), bild.GetPixel(c.Width \ 2, c.Height \ 2).ToArgb())
+                End Using
+            End Sub)
+        vorschau(1)
         Dim dialog = Antworte("OK")
         f.ButtonItem16.PerformClick()
         Assert.Single(dialog)
@@ -266,10 +281,14 @@ Public Class AussenTests
                   neu = ordner.SelectMany(Function(o) Directory.GetFiles(o, "*.pdf")).Except(vorher).ToList()
                   Return neu.Any() AndAlso File.ReadAllText(neu.First()).TrimEnd().EndsWith("%%EOF")
               End Function)
-        Assert.StartsWith("%PDF", File.ReadAllText(neu.First()))
-        Assert.Equal(1, seiten)
-        Im(Of PrintPreviewDialog)(Sub() f.ButtonItem53.PerformClick(), Sub() Warte(Function() seiten = 2))
         Assert.Equal(2, seiten)
+        vorschau(3)
+        Threading.Thread.Sleep(2000)
+        Assert.Single(ordner.SelectMany(Function(o) Directory.GetFiles(o, "*.pdf")).Except(vorher))
+        Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & neu.First() & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text = p.StandardOutput.ReadToEnd()
+        Assert.Contains("Alpha", text)
+        Assert.Contains("49,95", text)
         Assert.Equal("Alpha", f.PrintDocument1.DocumentName)
     End Sub
 
