@@ -79,9 +79,8 @@ Partial Public Class Form1
 
             ReadData()
 
-            ' On an empty list this assignment throws an argument exception, which Err reports as
-            ' number 5. The Catch below turns that number into the empty-database message.
-            ListBox1.SelectedIndex = 0
+            ' An empty list gets the empty-database message here, and the start goes on.
+            If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0 Else MessageBoxEx.Show("Vermutlich ist Ihre Datenbank leer. " & vbNewLine & "Erstellen Sie einen ersten Eintrag, um den " & vbNewLine & "Fehler nicht erneut angezeigt zu bekommen.", "Datenbank leer", MessageBoxButtons.OK, MessageBoxIcon.Error)
             GroupBox1.Text = ListBox1.Items.Count & " Einträge"
 
             Feldbezeichnungen()
@@ -110,14 +109,15 @@ Partial Public Class Form1
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
-            ' Error 5 here normally comes from selecting index 0 of an empty list. Every other
-            ' error only shows its number.
+            ' Error 5 is an argument error, as on an empty list. Every other error shows its
+            ' number and text.
             If Err.Number = 5 Then
                 MessageBoxEx.Show("Vermutlich ist Ihre Datenbank leer. " & vbNewLine & "Erstellen Sie einen ersten Eintrag, um den " & vbNewLine & "Fehler nicht erneut angezeigt zu bekommen.", "Datenbank leer", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End If
-            MsgBox(Err.Number)
+            Me.Cursor = Cursors.Default
+            MsgBox(Err.Number & " " & Err.Description)
         End Try
 
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class Form1
                     txtBenutzername.Text = row.Item("Benutzername")
                     txtLizenzcode.Text = row.Item("Lizenzcode")
                     txtSonstiges.Text = row.Item("Sonstiges")
-                    txtBemerkung.Text = row.Item("Bemerkung")
+                    txtBemerkung.Text = row.Item("Bemerkung").ToString
 
                     If Not System.DBNull.Value.Equals(row.Item("Download")) Then
                         DownloadPfad = row.Item("Download").ToString
@@ -195,6 +195,7 @@ Partial Public Class Form1
                         End If
                     Else
                         Privat = String.Empty
+                        txtPrivat.BackColor = Color.WhiteSmoke
                     End If
 
                     If Not System.DBNull.Value.Equals(row.Item("Geschaeftlich")) Then
@@ -206,6 +207,7 @@ Partial Public Class Form1
                         End If
                     Else
                         Geschaeftlich = String.Empty
+                        txtGeschaeftlich.BackColor = Color.WhiteSmoke
                     End If
 
                     If Not System.DBNull.Value.Equals(row.Item("Lizenzart")) Then
@@ -377,24 +379,26 @@ Partial Public Class Form1
 
     Private Sub txtSonstiges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSonstiges.Click
 
-        If CheckBoxItem3.Checked = True AndAlso txtSonstiges.Text > "" Then
-            If txtSonstiges.Text.StartsWith("http://") Then
-                frmBrowser.WebBrowser1.Url = New System.Uri(txtSonstiges.Text)
-                frmBrowser.Show(Me)
-            Else
-                txtSonstiges.Text = "http://" & txtSonstiges.Text
-                frmBrowser.WebBrowser1.Url = New System.Uri(txtSonstiges.Text)
-                frmBrowser.Show(Me)
+        Try
+            If CheckBoxItem3.Checked = True AndAlso txtSonstiges.Text > "" Then
+                If txtSonstiges.Text.StartsWith("http://") OrElse txtSonstiges.Text.StartsWith("https://") Then
+                    frmBrowser.WebBrowser1.Url = New System.Uri(txtSonstiges.Text)
+                    frmBrowser.Show(Me)
+                Else
+                    txtSonstiges.Text = "http://" & txtSonstiges.Text
+                    frmBrowser.WebBrowser1.Url = New System.Uri(txtSonstiges.Text)
+                    frmBrowser.Show(Me)
+                End If
             End If
-        End If
 
-        ' Without the internal browser, the raw text is passed to Process.Start, which opens it
-        ' with the shell's default handler.
-        If CheckBoxItem3.Checked = False AndAlso txtSonstiges.Text > "" Then
-            Process.Start(txtSonstiges.Text)
-        End If
-
-
+            ' Without the internal browser, the raw text is passed to Process.Start, which opens it
+            ' with the shell's default handler.
+            If CheckBoxItem3.Checked = False AndAlso txtSonstiges.Text > "" Then
+                Process.Start(txtSonstiges.Text)
+            End If
+        Catch ex As Exception
+            MsgBox("Browser kann nicht gestartet werden.")
+        End Try
 
     End Sub
 
@@ -403,7 +407,7 @@ Partial Public Class Form1
         Try
             ' Any failure from an unusable address or from the browser form is swallowed here
             ' without a message.
-            If txtSonstiges.Text.StartsWith("http://") Then
+            If txtSonstiges.Text.StartsWith("http://") OrElse txtSonstiges.Text.StartsWith("https://") Then
                 frmBrowser.WebBrowser1.Url = New System.Uri(txtSonstiges.Text)
                 frmBrowser.Show(Me)
             Else

@@ -153,36 +153,57 @@ Partial Public Class Form1
 #Region "Kontextmenüs"
     'Kontextmenüs Bemerkungen / Sonstiges
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
-        Clipboard.Clear()
-        Clipboard.SetText(txtBemerkung.Text)
-        ' The toast names the field by its configurable caption, so it follows renamed captions.
-        ToastNotification.Show(Me, My.Settings.Bezeichner5 & " kopiert", eToastPosition.MiddleCenter)
+        Try
+            Clipboard.Clear()
+            Clipboard.SetText(txtBemerkung.Text)
+            ' The toast names the field by its configurable caption, so it follows renamed captions.
+            ToastNotification.Show(Me, My.Settings.Bezeichner5 & " kopiert", eToastPosition.MiddleCenter)
+        Catch ex As Exception
+            ' An empty field cannot go to the clipboard; the error shows as a toast.
+            ToastNotification.Show(Me, ex.Message, My.Resources.Fehler, 3000, eToastGlowColor.Red, eToastPosition.MiddleCenter)
+        End Try
     End Sub
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
-        Clipboard.Clear()
-        Clipboard.SetText(txtSonstiges.Text)
-        ToastNotification.Show(Me, My.Settings.Bezeichner4 & " kopiert", eToastPosition.MiddleCenter)
+        Try
+            Clipboard.Clear()
+            Clipboard.SetText(txtSonstiges.Text)
+            ToastNotification.Show(Me, My.Settings.Bezeichner4 & " kopiert", eToastPosition.MiddleCenter)
+        Catch ex As Exception
+            ToastNotification.Show(Me, ex.Message, My.Resources.Fehler, 3000, eToastGlowColor.Red, eToastPosition.MiddleCenter)
+        End Try
     End Sub
 
 
     'Kontextmenüs Lizenzcode / Benutzername / Programmname
     Private Sub FeldKopierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FeldKopierenToolStripMenuItem.Click
-        Clipboard.Clear()
-        Clipboard.SetText(txtLizenzcode.Text)
-        ToastNotification.Show(Me, My.Settings.Bezeichner3 & " kopiert", eToastPosition.MiddleCenter)
+        Try
+            Clipboard.Clear()
+            Clipboard.SetText(txtLizenzcode.Text)
+            ToastNotification.Show(Me, My.Settings.Bezeichner3 & " kopiert", eToastPosition.MiddleCenter)
+        Catch ex As Exception
+            ToastNotification.Show(Me, ex.Message, My.Resources.Fehler, 3000, eToastGlowColor.Red, eToastPosition.MiddleCenter)
+        End Try
     End Sub
 
     Private Sub FeldKopierenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FeldKopierenToolStripMenuItem1.Click
-        Clipboard.Clear()
-        Clipboard.SetText(txtBenutzername.Text)
-        ToastNotification.Show(Me, My.Settings.Bezeichner2 & " kopiert", eToastPosition.MiddleCenter)
+        Try
+            Clipboard.Clear()
+            Clipboard.SetText(txtBenutzername.Text)
+            ToastNotification.Show(Me, My.Settings.Bezeichner2 & " kopiert", eToastPosition.MiddleCenter)
+        Catch ex As Exception
+            ToastNotification.Show(Me, ex.Message, My.Resources.Fehler, 3000, eToastGlowColor.Red, eToastPosition.MiddleCenter)
+        End Try
     End Sub
 
     Private Sub FeldKopierenToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FeldKopierenToolStripMenuItem2.Click
-        Clipboard.Clear()
-        Clipboard.SetText(txtProgrammname.Text)
-        ToastNotification.Show(Me, My.Settings.Bezeichner1 & " kopiert", eToastPosition.MiddleCenter)
+        Try
+            Clipboard.Clear()
+            Clipboard.SetText(txtProgrammname.Text)
+            ToastNotification.Show(Me, My.Settings.Bezeichner1 & " kopiert", eToastPosition.MiddleCenter)
+        Catch ex As Exception
+            ToastNotification.Show(Me, ex.Message, My.Resources.Fehler, 3000, eToastGlowColor.Red, eToastPosition.MiddleCenter)
+        End Try
     End Sub
 #End Region
 

@@ -411,7 +411,8 @@ Partial Public Class Form1
         ' FilterIndex is 1-based and follows the order of these pairs, so the Case numbers below
         ' must keep the same order as the filter string.
         SaveFileDialog1.Filter = "JPEG (*.jpg)|*.jpg|PNG (*.png)|*.png|BMP (*.bmp)|*.bmp|GIF (*.gif)|*.gif"
-        If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+        ' Without a picture there is nothing to save, so no dialog opens.
+        If PictureBox4.Image IsNot Nothing AndAlso SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             ' The format comes from the chosen filter, not from the typed extension. "bild.png"
             ' saved with the JPEG filter selected is written as JPEG.
             Select Case SaveFileDialog1.FilterIndex

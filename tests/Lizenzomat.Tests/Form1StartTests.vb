@@ -14,8 +14,11 @@ Public Class Form1StartTests
     <Fact>
     Public Sub LeereDatenbankMeldetSich()
         NeueDatenbank()
+        Global.Lizenzomat.My.MySettings.Default.Sterne = 3
         Dim meldung = Antworte("OK")
-        StarteForm1()
+        Dim f = StarteForm1()
         Assert.Contains("Datenbank leer", meldung.Single())
+        Assert.Equal("0 Einträge", f.GroupBox1.Text)
+        Assert.Equal(3, f.RatingItem1.RatingValue)
     End Sub
 End Class

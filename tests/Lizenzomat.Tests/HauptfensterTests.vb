@@ -39,7 +39,7 @@ Public Class HauptfensterTests
     End Function
 
     ''' <summary>Answers the next save dialog: file type (0-based), file name, Save.</summary>
-    Private Sub SpeichereUnter(datei As String, Optional typ As Integer = 0)
+    Private Function SpeichereUnter(datei As String, Optional typ As Integer = 0) As Timer
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal AndAlso x.GetType().Name = "DialogForm")
@@ -51,7 +51,8 @@ Public Class HauptfensterTests
                                Alle(d).OfType(Of Button).First(Function(x) x.Text = "Save").PerformClick()
                            End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     Private Function Exportiere(knopf As Button, datei As String) As String
         Dim meldung = Antworte("OK")
@@ -125,6 +126,8 @@ Public Class HauptfensterTests
         Assert.Equal("FeldB kopiert", Toast(f))
         Klicke(f.SymbolBox6)
         Assert.DoesNotContain("kopiert", Toast(f))
+        f.ToolStripMenuItem2.PerformClick()
+        Assert.DoesNotContain("kopiert", Toast(f))
 
         f.ButtonItem19.PerformClick()
         Dim text = Clipboard.GetText()
@@ -169,6 +172,11 @@ Public Class HauptfensterTests
             f.ScreenshotSpeichernUnterToolStripMenuItem.PerformClick()
             Assert.Equal(kopf(i), BitConverter.ToString(File.ReadAllBytes(Directory.GetFiles(".", "bild" & i & "*").Single()), 0, 2))
         Next
+        f.PictureBox4.Image = Nothing
+        Dim dialog = SpeichereUnter(Path.GetFullPath("ohne"))
+        f.ScreenshotSpeichernUnterToolStripMenuItem.PerformClick()
+        dialog.Dispose()
+        Assert.Empty(Directory.GetFiles(".", "ohne*"))
     End Sub
 
     <Fact>
