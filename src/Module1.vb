@@ -17,8 +17,11 @@ Module Module1
         cmd.Connection = conn
         cmd.CommandText = SQL
         conn.Open()
-        da.Fill(dt)
-        conn.Close()
+        Try
+            da.Fill(dt)
+        Finally
+            conn.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -124,6 +127,7 @@ Module Module1
             cmd.Parameters.AddWithValue("@TableName", TableName)
             cmd.Parameters.AddWithValue("@FieldName", FieldName)
             Dim value As Object = cmd.ExecuteScalar()
+            cn.Close()
             If Not value Is Nothing Then
                 Return Convert.ToInt32(value) > 0
             Else
@@ -159,7 +163,7 @@ Module Module1
                 Else
                     .subitems.add("")
                 End If
-                .subitems.add(dr("Bemerkung"))
+                .subitems.add(dr("Bemerkung").ToString)
             End With
         Next
     End Sub

@@ -78,7 +78,7 @@ Module Module2
                 text_download = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "lizenzomat.ini")
                 ' Only a version above the one running opens the update window and shows the
                 ' warning box.
-                If text_download > Application.ProductVersion Then
+                If New Version(text_download.Trim()) > New Version(Application.ProductVersion) Then
                     frmAutoUpdate.lblOnline.Text = "<b><font size=""+10""><font color=""#B02B2C"">" & text_download & "</font></font></b>"
                     frmAutoUpdate.Show(Form1)
                     Form1.WarningBox1.Visible = True
@@ -223,6 +223,7 @@ Module Module2
             cmd.Parameters.AddWithValue("@FieldName", FieldName)
 
             Dim Count As Object = cmd.ExecuteScalar()
+            con.Close()
 
             ' ExecuteScalar gives Nothing when no row comes back; that counts as a missing column.
             If Count IsNot Nothing Then
@@ -249,7 +250,7 @@ Module Module2
             If My.Computer.Network.IsAvailable = True Then
                 My.Computer.Network.DownloadFile(My.Settings.UpdateAdresse, Application.CommonAppDataPath & "lizenzomat.ini")
                 text_download = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "lizenzomat.ini")
-                If text_download > Application.ProductVersion Then
+                If New Version(text_download.Trim()) > New Version(Application.ProductVersion) Then
                     frmAutoUpdate.lblOnline.Text = "<b><font size=""+10""><font color=""#B02B2C"">" & text_download & "</font></font></b>"
                     frmAutoUpdate.Show(Form1)
                     Form1.WarningBox1.Visible = True
@@ -267,6 +268,7 @@ Module Module2
                 End If
             End If
         Catch ex As Exception
+            DevComponents.DotNetBar.MessageBoxEx.Show(ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

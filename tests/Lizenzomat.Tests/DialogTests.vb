@@ -159,6 +159,7 @@ Public Class DialogTests
     Public Sub KalenderListetAlleEintraege()
         Start("Alpha", "Beta")
         Sql("UPDATE Lizenzen SET Kaufdatum = '01.02.2020', Erneuerungsdatum = '01.02.2021', Bemerkung = @p WHERE Programmname = 'Alpha'", "Jahresabo")
+        Sql("UPDATE Lizenzen SET Bemerkung = NULL WHERE Programmname = 'Beta'")
         Dim f = StarteForm1()
         f.ButtonItem62.PerformClick()
         Dim k = Forms.frmKalender
