@@ -192,6 +192,7 @@ Partial Class Form1
         'PrintDialog1
         Me.PrintDialog1.Document = Me.PrintDocument1
         'PrintPreviewDialog1
+        Me.SaveFileDialog1.RestoreDirectory = True
         Me.PrintPreviewDialog1.Document = Me.PrintDocument1
         Me.PrintPreviewDialog1.Name = "PrintPreviewDialog1"
         'conProgrammname

@@ -58,9 +58,8 @@ Public Class frmDatenbanktools
         Me.Cursor = Cursors.WaitCursor
         lblDatenbankgroesse.Text = "n/v"
         lblGroesseDanach.Text = "n/v"
-        ' The size is read from the file next to the executable, so it is 0 if the database lives
-        ' elsewhere.
-        lblDatenbankgroesse.Text = GetFileSize(Application.StartupPath & "\Lizenzomat.sdf")
+        ' The size is read from the database file that the connection strings open.
+        lblDatenbankgroesse.Text = GetFileSize("Lizenzomat.sdf")
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -77,7 +76,7 @@ Public Class frmDatenbanktools
         ' after it returns.
         engine.Shrink()
 
-        lblGroesseDanach.Text = GetFileSize(Application.StartupPath & "\Lizenzomat.sdf")
+        lblGroesseDanach.Text = GetFileSize("Lizenzomat.sdf")
         MessageBoxEx.Show("Die Aktion wurde erfolgreich beendet.", "Aktion beendet", MessageBoxButtons.OK, MessageBoxIcon.None)
         ProgressBar1.Visible = False
         Me.Cursor = Cursors.Default
@@ -91,9 +90,8 @@ Public Class frmDatenbanktools
         ProgressBar1.Visible = True
         ' Compact with Nothing rebuilds the database into the same file.
         engine.Compact(Nothing)
-        engine.Compact("datasource = Lizenzomat.sdf;Password=<password>")
 
-        lblGroesseDanach.Text = GetFileSize(Application.StartupPath & "\Lizenzomat.sdf")
+        lblGroesseDanach.Text = GetFileSize("Lizenzomat.sdf")
         MessageBoxEx.Show("Die Aktion wurde erfolgreich beendet.", "Aktion beendet", MessageBoxButtons.OK, MessageBoxIcon.None)
         ProgressBar1.Visible = False
         Me.Cursor = Cursors.Default
@@ -111,7 +109,7 @@ Public Class frmDatenbanktools
             'Automatically fixed errors
             engine.Repair(Nothing, RepairOption.RecoverCorruptedRows)
 
-            lblGroesseDanach.Text = GetFileSize(Application.StartupPath & "\Lizenzomat.sdf")
+            lblGroesseDanach.Text = GetFileSize("Lizenzomat.sdf")
             MessageBoxEx.Show("Der Vorgang ist nun abgeschlossen.", "Aktion beendet", MessageBoxButtons.OK, MessageBoxIcon.None)
             ProgressBar1.Visible = False
             Me.Cursor = Cursors.Default
@@ -120,7 +118,7 @@ Public Class frmDatenbanktools
 
         End If
         'Database has no errors
-        lblGroesseDanach.Text = GetFileSize(Application.StartupPath & "\Lizenzomat.sdf")
+        lblGroesseDanach.Text = GetFileSize("Lizenzomat.sdf")
         MessageBoxEx.Show("Es wurden keine Fehler in der Datenbank gefunden.", "Aktion beendet", MessageBoxButtons.OK, MessageBoxIcon.None)
         ProgressBar1.Visible = False
         Me.Cursor = Cursors.Default

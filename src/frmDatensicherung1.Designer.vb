@@ -41,6 +41,11 @@ Partial Class frmDatensicherung1
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        Me.OpenFileDialog1.RestoreDirectory = True
+        '
+        'SaveFileDialog1
+        '
+        Me.SaveFileDialog1.RestoreDirectory = True
         '
         'WarningBox1
         '

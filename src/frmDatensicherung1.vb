@@ -22,8 +22,8 @@ Public Class frmDatensicherung1
             If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Cursor = Cursors.WaitCursor : NewLocalFile = SaveFileDialog1.FileName
 
-                ' If the database file is missing, nothing is copied, no message appears and the
-                ' date stays unchanged.
+                ' If the database file is missing, nothing is copied, an error shows and the date
+                ' stays unchanged.
                 If File.Exists(localFile) Then
                     File.Copy(localFile, NewLocalFile, True)
                     PanelEx1.Text = "Zuletzt am: " & Now
@@ -36,6 +36,9 @@ Public Class frmDatensicherung1
 
                     Cursor = Cursors.Default
                     If CheckBoxX1.Checked = True Then Me.Close()
+                Else
+                    Cursor = Cursors.Default
+                    MessageBoxEx.Show("Die Datenbank " & localFile & " wurde nicht gefunden.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
             Else
                 Cursor = Cursors.Default
@@ -70,8 +73,7 @@ Public Class frmDatensicherung1
                     'Liste neu einlesen
                     Form1.ListBox1.Items.Clear()
                     ReadData()
-                    ' With an empty list this throws, and the Catch below shows the error box.
-                    Form1.ListBox1.SelectedIndex = 0
+                    If Form1.ListBox1.Items.Count > 0 Then Form1.ListBox1.SelectedIndex = 0
                     Form1.GroupBox1.Text = Form1.ListBox1.Items.Count & " Einträge"
                     Cursor = Cursors.Default
                     If CheckBoxX1.Checked = True Then Me.Close()
@@ -106,10 +108,9 @@ Public Class frmDatensicherung1
         With FolderBrowserDialog1
             .ShowNewFolderButton = True : .RootFolder = Environment.SpecialFolder.MyComputer
             .Description = "Wählen Sie hier einen Ordner aus, in welchem das Backup gespeichert werden soll."
-            .ShowDialog()
+            ' On Cancel the folder stays as it was.
+            If .ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         End With
-        ' On Cancel, SelectedPath keeps its earlier value (empty the first time), and that value
-        ' still replaces the text.
         txtPfad.Text = FolderBrowserDialog1.SelectedPath
     End Sub
 
@@ -141,9 +142,11 @@ Public Class frmDatensicherung1
                 Cursor = Cursors.Default
                 If CheckBoxX1.Checked = True Then Me.Close()
             End If
-            ' Also reached when no database file exists, so the date is updated then as well.
-            PanelEx1.Text = "Zuletzt am: " & Now
-            My.Settings.DaSi_Datum = PanelEx1.Text : My.Settings.Save()
+            ' The date is updated only when a backup was made.
+            If File.Exists(localFile) Then
+                PanelEx1.Text = "Zuletzt am: " & Now
+                My.Settings.DaSi_Datum = PanelEx1.Text : My.Settings.Save()
+            End If
 
             Cursor = Cursors.Default
         Catch ex As Exception
@@ -169,7 +172,7 @@ Public Class frmDatensicherung1
                 'Liste neu einlesen
                 Form1.ListBox1.Items.Clear()
                 ReadData()
-                Form1.ListBox1.SelectedIndex = 0
+                If Form1.ListBox1.Items.Count > 0 Then Form1.ListBox1.SelectedIndex = 0
                 Form1.GroupBox1.Text = Form1.ListBox1.Items.Count & " Einträge"
                 Cursor = Cursors.Default
                 If CheckBoxX1.Checked = True Then Me.Close()

@@ -52,7 +52,7 @@ Public Class frmDatensicherungFTP
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
         Try
             Me.Cursor = Cursors.WaitCursor
-            My.Computer.Network.UploadFile((Application.StartupPath & "\Lizenzomat.sdf"), My.Settings.FTPurl & "Lizenzomat.dsi", My.Settings.FTPuser, KeyOff(My.Settings.FTPpasswort))
+            My.Computer.Network.UploadFile(Path.GetFullPath("Lizenzomat.sdf"), My.Settings.FTPurl & "Lizenzomat.dsi", My.Settings.FTPuser, KeyOff(My.Settings.FTPpasswort))
             DevComponents.DotNetBar.Controls.DesktopAlert.AlertPosition = 1
             DevComponents.DotNetBar.Controls.DesktopAlert.AlertColor = 0
             DevComponents.DotNetBar.Controls.DesktopAlert.AutoCloseTimeOut = 10
@@ -97,7 +97,7 @@ Public Class frmDatensicherungFTP
                 File.Copy(Global.System.Windows.Forms.Application.LocalUserAppDataPath & "\Lizenzomat.sdf", DB, True)
                 Form1.ListBox1.Items.Clear()
                 Call ReadData()
-                Form1.ListBox1.SelectedIndex = 0
+                If Form1.ListBox1.Items.Count > 0 Then Form1.ListBox1.SelectedIndex = 0
                 Form1.GroupBox1.Text = Form1.ListBox1.Items.Count & " Einträge"
                 File.Delete(Global.System.Windows.Forms.Application.LocalUserAppDataPath & "\Lizenzomat.sdf")
                 DevComponents.DotNetBar.Controls.DesktopAlert.AlertPosition = 1

@@ -50,6 +50,7 @@ Partial Class frmEinlesen
         '
         'OpenFileDialog1
         '
+        Me.OpenFileDialog1.RestoreDirectory = True
         Me.OpenFileDialog1.Title = "Datei öffnen"
         '
         'MetroStatusBar1

@@ -91,14 +91,14 @@ Public Class frmEinlesen
             OpenFileDialog1.FilterIndex = 3                                                                        'Filter "alle dateien" vorauswählen
             OpenFileDialog1.Title = "Datei öffnen"
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' FilterIndex now holds the filter the user picked. Only filter 2 parses RTF;
-                ' under "all files" an .rtf file opens as plain text showing its markup.
+                ' FilterIndex now holds the filter the user picked. Filter 2 parses RTF; under
+                ' "all files" an .rtf file is parsed as RTF too.
                 If OpenFileDialog1.FilterIndex = 1 Then
                     RichTextBoxEx2.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.PlainText)
                 ElseIf OpenFileDialog1.FilterIndex = 2 Then
                     RichTextBoxEx2.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
                 ElseIf OpenFileDialog1.FilterIndex = 3 Then
-                    RichTextBoxEx2.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.PlainText)
+                    RichTextBoxEx2.LoadFile(OpenFileDialog1.FileName, If(OpenFileDialog1.FileName.ToLower.EndsWith(".rtf"), RichTextBoxStreamType.RichText, RichTextBoxStreamType.PlainText))
                 End If
             End If
         Catch ex As Exception

@@ -40,6 +40,10 @@ Partial Class frmScreeny
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
+        'SaveFileDialog1
+        '
+        Me.SaveFileDialog1.RestoreDirectory = True
+        '
         'ButtonX1
         '
         Me.ButtonX1.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton

@@ -118,8 +118,16 @@ Namespace System.Data.SqlServerCe
             Run("VACUUM")
         End Sub
 
+        ' Without a destination the file is compacted in place; a destination gets a new
+        ' compacted copy and must not exist yet.
         Public Sub Compact(destConnection As String)
-            Run("VACUUM")
+            If String.IsNullOrEmpty(destConnection) Then
+                Run("VACUUM")
+                Return
+            End If
+            Dim ziel = New DbConnectionStringBuilder With {.ConnectionString = destConnection}("datasource").ToString
+            If IO.File.Exists(ziel) Then Throw New IO.IOException("The database file already exists: " & ziel)
+            Run("VACUUM INTO '" & IO.Path.GetFullPath(ziel).Replace("'", "''") & "'")
         End Sub
 
         Public Function Verify() As Boolean

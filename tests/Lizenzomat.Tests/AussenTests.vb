@@ -10,8 +10,6 @@ Public Class AussenTests
     Private ReadOnly Einst As Lizenzomat.My.MySettings = Global.Lizenzomat.My.MySettings.Default
     Private ReadOnly Dateien As New Concurrent.ConcurrentDictionary(Of String, Byte())
     Private Http As HttpListener
-    Private Kopiert As Boolean
-    Private ReadOnly StartDb As String = System.Windows.Forms.Application.StartupPath & "/Lizenzomat.sdf"
 
     Private Function Start(ParamArray programme As String()) As String
         Dim ordner = NeueDatenbank(programme)
@@ -51,7 +49,6 @@ Public Class AussenTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Http IsNot Nothing Then Http.Close()
-        If Kopiert Then File.Delete(StartDb)
     End Sub
 
     Private Shared Sub Warte(bedingung As Func(Of Boolean))
@@ -79,12 +76,12 @@ Public Class AussenTests
     <Fact>
     Public Sub UpdateBeimStartZeigtNeueVersion()
         Start("Alpha")
-        Dateien("/lizenzomat.ini") = Text.Encoding.UTF8.GetBytes("99.0.0")
+        Dateien("/lizenzomat.ini") = Text.Encoding.UTF8.GetBytes("10.0.0")
         Einst.UpdateAdresse = HttpAdresse() & "lizenzomat.ini"
         Einst.AutoUpdate = True
         Dim f = StarteForm1()
         Assert.True(Forms.frmAutoUpdate.Visible)
-        Assert.Contains("99.0.0", Forms.frmAutoUpdate.lblOnline.Text)
+        Assert.Contains("10.0.0", Forms.frmAutoUpdate.lblOnline.Text)
         Assert.True(f.WarningBox1.Visible)
         Assert.Contains(Application.OpenForms.Cast(Of Form), Function(x) x.Name = "DesktopAlert" AndAlso x.Text.Contains("neue Version"))
     End Sub
@@ -96,11 +93,12 @@ Public Class AussenTests
         Dim meldung = Antworte("OK")
         Einst.UpdateAdresse = "http://127.0.0.1:9/lizenzomat.ini"
         f.ButtonItem24.PerformClick()
-        Assert.Empty(meldung)
+        Assert.StartsWith("Fehler:", meldung.Single())
         Dim laufend = f.Text.Split(" "c)(1).Substring(1)
         Assert.Matches("^\d+\.\d+", laufend)
-        Dateien("/lizenzomat.ini") = Text.Encoding.UTF8.GetBytes(laufend)
+        Dateien("/lizenzomat.ini") = Text.Encoding.UTF8.GetBytes(laufend & vbCrLf)
         Einst.UpdateAdresse = HttpAdresse() & "lizenzomat.ini"
+        meldung = Antworte("OK")
         f.ButtonItem24.PerformClick()
         Assert.Contains("Sie verwenden die aktuellste Version.", meldung.Single())
         Assert.False(f.WarningBox1.Visible)
@@ -164,12 +162,9 @@ Public Class AussenTests
     <Fact>
     Public Sub FtpSicherungHochRunterLoeschen()
         Start("Alpha", "Beta")
-        File.Copy("Lizenzomat.sdf", StartDb, True) : Kopiert = True
-        Sql("DELETE FROM Lizenzen WHERE Programmname = 'Beta'")
         Dim aufServer = Path.Combine(Umg("LIZ_FTP_DIR"), "Lizenzomat.dsi")
         File.Delete(aufServer)
         Dim f = StarteForm1()
-        Assert.Equal(1, f.ListBox1.Items.Count)
         Im(Of Lizenzomat.frmDatensicherungFTP)(Sub() f.ButtonItem23.PerformClick(),
             Sub(d)
                 d.txtServerURL.Text = Umg("LIZ_FTP")
@@ -183,7 +178,9 @@ Public Class AussenTests
                 Assert.NotEqual("geheim", Einst.FTPpasswort)
                 Assert.Equal("geheim", d.KeyOff(Einst.FTPpasswort))
                 d.ButtonX1.PerformClick()
-                Assert.Equal(File.ReadAllBytes(StartDb), File.ReadAllBytes(aufServer))
+                Assert.Equal(File.ReadAllBytes("Lizenzomat.sdf"), File.ReadAllBytes(aufServer))
+                Sql("DELETE FROM Lizenzen WHERE Programmname = 'Beta'")
+                f.ListBox1.Items.Clear()
                 d.ButtonX2.PerformClick()
                 Assert.Equal({"Alpha", "Beta"}, f.ListBox1.Items.Cast(Of String))
                 Assert.Equal("2 Einträge", f.GroupBox1.Text)
@@ -196,7 +193,6 @@ Public Class AussenTests
     <Fact>
     Public Sub FtpFalschesPasswortZeigtFehler()
         Start("Alpha")
-        File.Copy("Lizenzomat.sdf", StartDb, True) : Kopiert = True
         Dim aufServer = Path.Combine(Umg("LIZ_FTP_DIR"), "Lizenzomat.dsi")
         File.Delete(aufServer)
         Einst.FTPurl = Umg("LIZ_FTP") : Einst.FTPuser = "lizenz"
@@ -306,6 +302,9 @@ Public Class AussenTests
         f.txtSonstiges.Text = "http://example.net/a"
         Klick(f.txtSonstiges)
         Assert.Equal("http://example.net/a", f.txtSonstiges.Text)
+        f.txtSonstiges.Text = "https://example.net/b"
+        Klick(f.txtSonstiges)
+        Assert.Equal("https://example.net/b", f.txtSonstiges.Text)
         Forms.frmBrowser.Close()
         Klick(f.SymbolBox1)
         Assert.True(Forms.frmBrowser.Visible)
@@ -327,6 +326,9 @@ Public Class AussenTests
         Assert.NotEmpty(Toast(f))
         Dim meldung = Antworte("OK")
         f.ToolStripMenuItem4.PerformClick()
+        Assert.StartsWith("Lizenzomat:", meldung.Single())
+        meldung = Antworte("OK")
+        Klick(f.txtSonstiges)
         Assert.StartsWith("Lizenzomat:", meldung.Single())
         Assert.True(f.Visible)
     End Sub
