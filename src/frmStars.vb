@@ -25,9 +25,10 @@ Public Class frmStars
 
             Dim SmptMail As New SmtpClient(My.Settings.SmtpServer)
             SmptMail.Port = 25
-            SmptMail.EnableSsl = False
+            SmptMail.EnableSsl = True
             SmptMail.Credentials = New System.Net.NetworkCredential("host@pelbemex-nrw.de", "YOUR_SMTP_PASSWORD")
             SmptMail.Send(EMail)
+            SmptMail.Dispose() : EMail.Dispose()
 
             MessageBoxEx.Show("Vielen Dank, wir haben Ihre Bewertung erhalten." + vbNewLine + _
                                 "Wenn Sie eine E-Mail Adresse angegeben haben," + vbNewLine + _
