@@ -3,7 +3,7 @@ Imports Lizenzomat.My.MyProject
 
 ''' <summary>Jobs that reach outside: update check, rating mail, FTP backup, download, printer,
 ''' links and paths. Needs the services of .ci/run (FTP, SMTP, CUPS) and the variables LIZ_FTP,
-''' LIZ_FTP_DIR, LIZ_MAILBOX and LIZ_SMTP_CERT; HTTP is served by the test itself.</summary>
+''' LIZ_FTP_DIR and LIZ_MAILBOX; HTTP is served by the test itself.</summary>
 Public Class AussenTests
     Implements IDisposable
 
@@ -49,7 +49,6 @@ Public Class AussenTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Http IsNot Nothing Then Http.Close()
-        ServicePointManager.ServerCertificateValidationCallback = Nothing
     End Sub
 
     Private Shared Sub Warte(bedingung As Func(Of Boolean))
@@ -110,9 +109,6 @@ Public Class AussenTests
     Public Sub BewertungWirdGemailt()
         Start("Alpha")
         Einst.SmtpServer = "127.0.0.1"
-        ' The local server's own certificate is the only one taken.
-        Dim eigenes = New System.Security.Cryptography.X509Certificates.X509Certificate(Umg("LIZ_SMTP_CERT")).GetCertHashString()
-        ServicePointManager.ServerCertificateValidationCallback = Function(s, c, k, fehler) c.GetCertHashString() = eigenes
         Dim neu = Path.Combine(Umg("LIZ_MAILBOX"), "new")
         Dim vorher = If(Directory.Exists(neu), Directory.GetFiles(neu), {})
         Dim f = StarteForm1()
