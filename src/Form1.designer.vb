@@ -189,10 +189,11 @@ Partial Class Form1
         Me.MetroStatusBar1 = New DevComponents.DotNetBar.Metro.MetroStatusBar()
         Me.GroupBox1 = New DevComponents.DotNetBar.LabelItem()
         Me.SuspendLayout()
+        'SaveFileDialog1
+        Me.SaveFileDialog1.RestoreDirectory = True
         'PrintDialog1
         Me.PrintDialog1.Document = Me.PrintDocument1
         'PrintPreviewDialog1
-        Me.SaveFileDialog1.RestoreDirectory = True
         Me.PrintPreviewDialog1.Document = Me.PrintDocument1
         Me.PrintPreviewDialog1.Name = "PrintPreviewDialog1"
         'conProgrammname

@@ -141,9 +141,7 @@ Public Class frmDatensicherung1
 
                 Cursor = Cursors.Default
                 If CheckBoxX1.Checked = True Then Me.Close()
-            End If
-            ' The date is updated only when a backup was made.
-            If File.Exists(localFile) Then
+                ' The date is updated only when a backup was made.
                 PanelEx1.Text = "Zuletzt am: " & Now
                 My.Settings.DaSi_Datum = PanelEx1.Text : My.Settings.Save()
             End If
