@@ -10,27 +10,27 @@ Partial Public Class Form1
         ExportTXT = ExportTXT & My.Settings.Bezeichner1 & vbNewLine
         ' Each heading is underlined with exactly as many "=" as it has characters. For example,
         ' an 8-character caption gets "========".
-        Dim ldlen As Long = Len(My.Settings.Bezeichner1)
-        Dim sayu As String = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Dim Zeichenanzahl As Long = Len(My.Settings.Bezeichner1)
+        Dim Unterstreichung As String = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & txtProgrammname.Text & vbNewLine & vbNewLine
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner8 & vbNewLine
-        ldlen = Len(My.Settings.Bezeichner8)
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner8)
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & txtKaufdatum.Text & vbNewLine & vbNewLine
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner9 & vbNewLine
-        ldlen = Len(My.Settings.Bezeichner9)
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner9)
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & txtErneuerungsdatum.Text & vbNewLine & vbNewLine
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner12 & vbNewLine
-        ldlen = Len(My.Settings.Bezeichner12)
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner12)
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & txtLizenzart.Text & vbNewLine & vbNewLine
 
         ' Privat = "1" takes txtPrivat, anything else takes txtGeschaeftlich. The printout shows
@@ -39,66 +39,66 @@ Partial Public Class Form1
             ExportTXT = ExportTXT & "Einsatz der Lizenz" & vbNewLine
             ' 18 is the length of "Einsatz der Lizenz" (7 + 1 + 3 + 1 + 6). If the heading text
             ' changes, this count has to change with it.
-            sayu = New String("="c, CInt(18))
-            ExportTXT = ExportTXT & sayu & vbNewLine
+            Unterstreichung = New String("="c, CInt(18))
+            ExportTXT = ExportTXT & Unterstreichung & vbNewLine
             ExportTXT = ExportTXT & txtPrivat.Text & vbNewLine & vbNewLine
         Else
             ExportTXT = ExportTXT & "Einsatz der Lizenz" & vbNewLine
-            sayu = New String("="c, CInt(18))
-            ExportTXT = ExportTXT & sayu & vbNewLine
+            Unterstreichung = New String("="c, CInt(18))
+            ExportTXT = ExportTXT & Unterstreichung & vbNewLine
             ExportTXT = ExportTXT & txtGeschaeftlich.Text & vbNewLine & vbNewLine
         End If
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner2 & vbNewLine
-        ldlen = Len(My.Settings.Bezeichner2)
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner2)
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & txtBenutzername.Text & vbNewLine & vbNewLine
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner3 & vbNewLine
-        ldlen = Len(My.Settings.Bezeichner3)
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner3)
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & txtLizenzcode.Text & vbNewLine & vbNewLine
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner4 & vbNewLine
-        ldlen = Len(My.Settings.Bezeichner4)
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner4)
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & txtSonstiges.Text & vbNewLine & vbNewLine
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner6 & vbNewLine
-        ldlen = Len(My.Settings.Bezeichner6)
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner6)
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ' DownloadPfad and PfadInstall are form fields, not text boxes, so they hold whatever was
         ' last assigned to them.
         ExportTXT = ExportTXT & DownloadPfad & vbNewLine & vbNewLine
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner7 & vbNewLine
-        ldlen = Len(My.Settings.Bezeichner7)
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner7)
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & PfadInstall & vbNewLine & vbNewLine
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner5 & vbNewLine
-        ldlen = Len(My.Settings.Bezeichner5)
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner5)
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & txtBemerkung.Text & vbNewLine & vbNewLine
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner13 & vbNewLine
-        ldlen = Len(My.Settings.Bezeichner13)
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner13)
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & txtLizenzanzahl.Text & vbNewLine & vbNewLine
 
         ExportTXT = ExportTXT & My.Settings.Bezeichner14 & " (" & My.Settings.Bezeichner15 & ")" & vbNewLine
         ' The underline also counts " (" and ")". For example, "Kosten" and "EUR" give "Kosten
         ' (EUR)", which is 12 characters and so 12 equals signs.
-        ldlen = Len(My.Settings.Bezeichner14 & " (" & My.Settings.Bezeichner15 & ")")
-        sayu = New String("="c, CInt(ldlen))
-        ExportTXT = ExportTXT & sayu & vbNewLine
+        Zeichenanzahl = Len(My.Settings.Bezeichner14 & " (" & My.Settings.Bezeichner15 & ")")
+        Unterstreichung = New String("="c, CInt(Zeichenanzahl))
+        ExportTXT = ExportTXT & Unterstreichung & vbNewLine
         ExportTXT = ExportTXT & txtLizenzkosten.Text & vbNewLine & vbNewLine
 
         'Daten zur Zwischenablage hinzufügen

@@ -420,7 +420,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub txtSuche_TextChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSuche.TextChanged
+    Private Sub txtSuche_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSuche.TextChanged
 
         ' FindString matches the start of an item and ignores case. With no match it returns -1,
         ' which clears the selection.

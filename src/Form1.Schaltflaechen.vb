@@ -250,11 +250,7 @@ Partial Public Class Form1
         ButtonItem59_Click(Nothing, Nothing)
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause binds this method to btnPrivatanbieter.Click; the method name does not
-    ''' reflect that. Keep the clause if the control is renamed.
-    ''' </summary>
-    Private Sub ButtonX7_Click(sender As Object, e As EventArgs) Handles btnPrivatanbieter.Click
+    Private Sub btnPrivatanbieter_Click(sender As Object, e As EventArgs) Handles btnPrivatanbieter.Click
         Try
             Me.Cursor = Cursors.WaitCursor
             ' The text is passed to Process.Start as it stands. A URL opens in the default browser

@@ -60,7 +60,7 @@ Module Module1
             Form1.ListBox1.Items.Add(dr("Programmname"))
         Next
     End Sub
-    Public Sub ReadDate_Benutzer()
+    Public Sub ReadData_Benutzer()
         Try
             frmBenutzer.Cursor = Cursors.WaitCursor
             getSQL("SELECT * FROM   Benutzer where (ID = '001')")

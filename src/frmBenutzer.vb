@@ -8,7 +8,7 @@ Public Class frmBenutzer
         Upgrade_der_Datenbank2()
 
         'Daten eintragen
-        Call ReadDate_Benutzer()
+        Call ReadData_Benutzer()
 
         benAnrede.Select()
     End Sub

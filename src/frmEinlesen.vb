@@ -8,7 +8,7 @@ Public Class frmEinlesen
         My.Settings.Save()
     End Sub
 
-    Private Sub frmEinlesen2_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmEinlesen_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.Cursor = Cursors.WaitCursor
         Form1.Akzent(My.Settings.Akzentfarbe)
         ' GetText returns an empty string when the clipboard holds no text, so the "n/v"

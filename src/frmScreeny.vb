@@ -59,7 +59,7 @@ Public Class frmScreeny
         Me.Close()
     End Sub
 
-    Private Sub ButtonX6_Click(sender As Object, e As EventArgs) Handles btnKopieSpeichern.Click
+    Private Sub btnKopieSpeichern_Click(sender As Object, e As EventArgs) Handles btnKopieSpeichern.Click
         SaveFileDialog1.Title = "Screenshot speichern unter..."
         SaveFileDialog1.Filter = "JPEG (*.jpg)|*.jpg|PNG (*.png)|*.png|BMP (*.bmp)|*.bmp|GIF (*.gif)|*.gif"
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then

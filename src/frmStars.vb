@@ -23,12 +23,12 @@ Public Class frmStars
             EMail.IsBodyHtml = True
             EMail.Body = MailText
 
-            Dim SmptMail As New SmtpClient(My.Settings.SmtpServer)
-            SmptMail.Port = 25
-            SmptMail.EnableSsl = True
-            SmptMail.Credentials = New System.Net.NetworkCredential("host@pelbemex-nrw.de", "YOUR_SMTP_PASSWORD")
-            SmptMail.Send(EMail)
-            SmptMail.Dispose() : EMail.Dispose()
+            Dim SmtpMail As New SmtpClient(My.Settings.SmtpServer)
+            SmtpMail.Port = 25
+            SmtpMail.EnableSsl = True
+            SmtpMail.Credentials = New System.Net.NetworkCredential("host@pelbemex-nrw.de", "YOUR_SMTP_PASSWORD")
+            SmtpMail.Send(EMail)
+            SmtpMail.Dispose() : EMail.Dispose()
 
             MessageBoxEx.Show("Vielen Dank, wir haben Ihre Bewertung erhalten." + vbNewLine + _
                                 "Wenn Sie eine E-Mail Adresse angegeben haben," + vbNewLine + _
