@@ -39,12 +39,12 @@ Partial Public Class Form1
             ExportTXT = ExportTXT & "Einsatz der Lizenz" & vbNewLine
             ' 18 is the length of "Einsatz der Lizenz" (7 + 1 + 3 + 1 + 6). If the heading text
             ' changes, this count has to change with it.
-            Unterstreichung = New String("="c, CInt(18))
+            Unterstreichung = New String("="c, 18)
             ExportTXT = ExportTXT & Unterstreichung & vbNewLine
             ExportTXT = ExportTXT & txtPrivat.Text & vbNewLine & vbNewLine
         Else
             ExportTXT = ExportTXT & "Einsatz der Lizenz" & vbNewLine
-            Unterstreichung = New String("="c, CInt(18))
+            Unterstreichung = New String("="c, 18)
             ExportTXT = ExportTXT & Unterstreichung & vbNewLine
             ExportTXT = ExportTXT & txtGeschaeftlich.Text & vbNewLine & vbNewLine
         End If

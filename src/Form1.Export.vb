@@ -90,14 +90,14 @@ Partial Public Class Form1
                 ExportTXT = ExportTXT & "Einsatz der Lizenz" & vbCrLf
                 ' 18 is the length of "Einsatz der Lizenz". If the heading text changes, this
                 ' number must change with it.
-                Unterstreichung = New String("="c, CInt(18))
+                Unterstreichung = New String("="c, 18)
                 ExportTXT = ExportTXT & Unterstreichung & vbCrLf
                 ExportTXT = ExportTXT & My.Settings.Bezeichner10 & vbCrLf & vbCrLf
             End If
 
             If Geschaeftlich = "1" Then
                 ExportTXT = ExportTXT & "Einsatz der Lizenz" & vbCrLf
-                Unterstreichung = New String("="c, CInt(18))
+                Unterstreichung = New String("="c, 18)
                 ExportTXT = ExportTXT & Unterstreichung & vbCrLf
                 ExportTXT = ExportTXT & My.Settings.Bezeichner11 & vbCrLf & vbCrLf
             End If
@@ -371,7 +371,7 @@ Partial Public Class Form1
         frmSchriftTab.ShowDialog(Me)
         ' The font is built again after the dialog closes, so a Tab_Fontsize changed there takes
         ' effect at once.
-        ListBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", CSng(My.Settings.Tab_Fontsize), FontStyle.Bold)
+        ListBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", My.Settings.Tab_Fontsize, FontStyle.Bold)
 
     End Sub
 
