@@ -8,8 +8,6 @@ Imports System.Drawing.Imaging
 Partial Public Class Form1
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 
-    'Wird vom Windows Form-Designer benötigt.
-
     Private Sub ButtonItem74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem74.Click
         Try
             Clipboard.Clear()
