@@ -531,11 +531,3 @@ Namespace DevComponents.Editors
         End Function
     End Class
 End Namespace
-
-Namespace DevComponents.Schedule.Model
-
-End Namespace
-
-Namespace DevComponents.DotNetBar.Schedule
-
-End Namespace

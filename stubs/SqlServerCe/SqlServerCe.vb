@@ -6,16 +6,16 @@ Imports Mono.Data.Sqlite
 Namespace System.Data.SqlServerCe
 
     Public Class SqlCeConnection
-        Friend C As New SqliteConnection
-        Private S As String
+        Friend Sqlite As New SqliteConnection
+        Private mConnectionString As String
 
         Public Property ConnectionString As String
             Get
-                Return S
+                Return mConnectionString
             End Get
             Set(value As String)
-                S = value
-                C.ConnectionString = Map(value)
+                mConnectionString = value
+                Sqlite.ConnectionString = Map(value)
             End Set
         End Property
 
@@ -25,17 +25,17 @@ Namespace System.Data.SqlServerCe
         End Function
 
         Public Sub Open()
-            C.Open()
+            Sqlite.Open()
         End Sub
 
         Public Sub Close()
-            C.Close()
+            Sqlite.Close()
         End Sub
     End Class
 
     Public Class SqlCeCommand
-        Friend C As New SqliteCommand
-        Private Cn As SqlCeConnection
+        Friend Sqlite As New SqliteCommand
+        Private mConnection As SqlCeConnection
 
         Public Sub New()
         End Sub
@@ -47,39 +47,39 @@ Namespace System.Data.SqlServerCe
 
         Public Property Connection As SqlCeConnection
             Get
-                Return Cn
+                Return mConnection
             End Get
             Set(value As SqlCeConnection)
-                Cn = value
-                C.Connection = value.C
+                mConnection = value
+                Sqlite.Connection = value.Sqlite
             End Set
         End Property
 
         Public Property CommandText As String
             Get
-                Return C.CommandText
+                Return Sqlite.CommandText
             End Get
             Set(value As String)
-                C.CommandText = Regex.Replace(value, "Information_Schema\.Columns", "(SELECT m.name AS Table_Name, p.name AS Column_Name FROM sqlite_master m, pragma_table_info(m.name) p)", RegexOptions.IgnoreCase)
+                Sqlite.CommandText = Regex.Replace(value, "Information_Schema\.Columns", "(SELECT m.name AS Table_Name, p.name AS Column_Name FROM sqlite_master m, pragma_table_info(m.name) p)", RegexOptions.IgnoreCase)
             End Set
         End Property
 
-        Public ReadOnly Property Parameters As New SqlCeParameterCollection With {.P = C.Parameters}
+        Public ReadOnly Property Parameters As New SqlCeParameterCollection With {.Sqlite = Sqlite.Parameters}
 
         Public Function ExecuteNonQuery() As Integer
-            Return C.ExecuteNonQuery()
+            Return Sqlite.ExecuteNonQuery()
         End Function
 
         Public Function ExecuteScalar() As Object
-            Return C.ExecuteScalar()
+            Return Sqlite.ExecuteScalar()
         End Function
     End Class
 
     Public Class SqlCeParameterCollection
-        Friend P As SqliteParameterCollection
+        Friend Sqlite As SqliteParameterCollection
 
         Public Sub AddWithValue(name As String, value As Object)
-            P.AddWithValue(name, value)
+            Sqlite.AddWithValue(name, value)
         End Sub
     End Class
 
@@ -87,7 +87,7 @@ Namespace System.Data.SqlServerCe
         Inherits DbDataAdapter
 
         Public Sub New(cmd As SqlCeCommand)
-            SelectCommand = cmd.C
+            SelectCommand = cmd.Sqlite
         End Sub
 
         Public Sub New(sql As String, cn As SqlCeConnection)
@@ -101,14 +101,14 @@ Namespace System.Data.SqlServerCe
     End Class
 
     Public Class SqlCeEngine
-        Private S As String
+        Private mConnectionString As String
 
         Public Sub New(connectionString As String)
-            S = connectionString
+            mConnectionString = connectionString
         End Sub
 
         Private Function Run(sql As String) As Object
-            Using c As New SqliteConnection(SqlCeConnection.Map(S))
+            Using c As New SqliteConnection(SqlCeConnection.Map(mConnectionString))
                 c.Open()
                 Return New SqliteCommand(sql, c).ExecuteScalar()
             End Using
