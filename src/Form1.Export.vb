@@ -461,7 +461,7 @@ Partial Public Class Form1
 
             ' The path is handed over before ShowDialog, so the dialog has it during its whole
             ' lifetime.
-            frmDownload.DownloadPfad2 = DownloadPfad
+            frmDownload.DownloadPfad = DownloadPfad
             frmDownload.ShowDialog(Me)
 
         Catch ex As System.Exception

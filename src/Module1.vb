@@ -75,8 +75,8 @@ Module Module1
                     frmBenutzer.benVorname.Text = dr("Vorname")
                     frmBenutzer.benNachname.Text = dr("Nachname")
                     frmBenutzer.benStrasse.Text = dr("Strasse")
-                    ' PLZ_NEU is added later by Upgrade_der_Datenbank2, so existing rows can hold
-                    ' NULL there. Only this field is checked for DBNull.
+                    ' PLZ_NEU is added later by Upgrade_der_Datenbank_Benutzer, so existing rows can
+                    ' hold NULL there. Only this field is checked for DBNull.
                     If System.DBNull.Value.Equals(dr("PLZ_NEU")) = False Then
                         frmBenutzer.benPLZ.Text = dr("PLZ_NEU").ToString
                     End If
@@ -92,7 +92,7 @@ Module Module1
             MsgBox(Err.Number & "   " & Err.Description)
         End Try
     End Sub
-    Public Sub Upgrade_der_Datenbank2()
+    Public Sub Upgrade_der_Datenbank_Benutzer()
         Try
             ' The column is added only when it is missing, so this can run at every start without
             ' altering the table twice.

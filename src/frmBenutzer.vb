@@ -5,7 +5,7 @@ Public Class frmBenutzer
 
     Private Sub frmBenutzer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Upgrade_der_Datenbank2()
+        Upgrade_der_Datenbank_Benutzer()
 
         'Daten eintragen
         Call ReadData_Benutzer()

@@ -7,7 +7,7 @@ Imports System.Drawing.Color
 
 Public Class frmDownload
 
-    Public DownloadPfad2 As String
+    Public DownloadPfad As String
     Public DownloadDateiZeichen As Integer
 
 
@@ -27,28 +27,28 @@ Public Class frmDownload
         CheckPfad.Checked = My.Settings.LocalPfad_Check
 
         If CheckPfad.Checked = True Then
-            txtLocalFile.Text = My.Settings.LocalPfad & "\" & DownloadPfad2.Substring(DownloadPfad2.LastIndexOf("/") + 1)
+            txtLocalFile.Text = My.Settings.LocalPfad & "\" & DownloadPfad.Substring(DownloadPfad.LastIndexOf("/") + 1)
         End If
 
         If CheckPfad.Checked = False Then
-            txtLocalFile.Text = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & DownloadPfad2.Substring(DownloadPfad2.LastIndexOf("/") + 1)
+            txtLocalFile.Text = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & DownloadPfad.Substring(DownloadPfad.LastIndexOf("/") + 1)
         End If
 
         Button2.Enabled = False
-        lblDownloadURL.Text = DownloadPfad2
+        lblDownloadURL.Text = DownloadPfad
 
         If (lblDownloadURL.Text.StartsWith("https://")) Then
 
-            DownloadPfad2 = lblDownloadURL.Text
+            DownloadPfad = lblDownloadURL.Text
 
         ElseIf (lblDownloadURL.Text.StartsWith("http://")) Then
 
-            DownloadPfad2 = lblDownloadURL.Text
+            DownloadPfad = lblDownloadURL.Text
 
         Else
 
             lblDownloadURL.Text = "http://" & lblDownloadURL.Text
-            DownloadPfad2 = lblDownloadURL.Text
+            DownloadPfad = lblDownloadURL.Text
 
         End If
 
@@ -63,7 +63,7 @@ Public Class frmDownload
             FolderBrowserDialog1.Description = "Bitte wählen Sie hier den Pfad aus, wohin die Datei geladen werden soll."
             If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
 
-                txtLocalFile.Text = FolderBrowserDialog1.SelectedPath & "\" & DownloadPfad2.Substring(DownloadPfad2.LastIndexOf("/") + 1)
+                txtLocalFile.Text = FolderBrowserDialog1.SelectedPath & "\" & DownloadPfad.Substring(DownloadPfad.LastIndexOf("/") + 1)
                 My.Settings.LocalPfad = FolderBrowserDialog1.SelectedPath
             End If
 
@@ -82,7 +82,7 @@ Public Class frmDownload
         Button1.Enabled = False
 
         Try
-            httpClient.DownloadFileAsync(New Uri(DownloadPfad2), txtLocalFile.Text)
+            httpClient.DownloadFileAsync(New Uri(DownloadPfad), txtLocalFile.Text)
             lblProgress.Visible = True
             ProgressBar1.Visible = True
 
